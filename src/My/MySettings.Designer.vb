@@ -44,4 +44,13 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.Windows_Panel.My.MySettings
+            Get
+                Return Global.Windows_Panel.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
