@@ -11,4 +11,12 @@ Public Class UpdatingTests
         Application.OpenForms.OfType(Of Form2)().Single().Close()
         dialog.Close()
     End Sub
+
+    <Fact>
+    Public Sub StartMakesUpdatingTheMainForm()
+        Dim appType = GetType(updating).Assembly.GetType("Windows_Panel.My.MyApplication")
+        Dim app As Object = Activator.CreateInstance(appType)
+        appType.GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(app, Nothing)
+        Assert.IsType(Of updating)(app.ApplicationContext.MainForm)
+    End Sub
 End Class
